@@ -1,0 +1,3 @@
+Public Class App_Splash
+
+End Class

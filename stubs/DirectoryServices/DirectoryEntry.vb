@@ -1,0 +1,25 @@
+' Stand-in for the WinNT: provider of System.DirectoryServices (Windows' network browsing).
+' "WinNT:" holds one domain, WORKGROUP; "WinNT://WORKGROUP" holds one computer per host name
+' of a hosts file: the one WINNT_HOSTS names, else /etc/hosts.
+Imports System.IO
+
+Public Class DirectoryEntry
+    Public Property Path As String
+    Public Property Name As String
+    Public Property SchemaClassName As String
+
+    Public ReadOnly Property Children() As IEnumerable(Of DirectoryEntry)
+        Get
+            If Path = "WinNT:" Then
+                Return {New DirectoryEntry With {.Path = "WinNT://WORKGROUP", .Name = "WORKGROUP", .SchemaClassName = "Domain"}}
+            ElseIf Path = "WinNT://WORKGROUP" Then
+                Dim hostsFile As String = If(Environment.GetEnvironmentVariable("WINNT_HOSTS"), "/etc/hosts")
+                Return File.ReadAllLines(hostsFile) _
+                    .SelectMany(Function(line) line.Split("#"c)(0).Split({" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries).Skip(1)) _
+                    .Distinct() _
+                    .Select(Function(host) New DirectoryEntry With {.Path = Path & "/" & host, .Name = host, .SchemaClassName = "Computer"})
+            End If
+            Throw New IOException("No such directory path: " & Path)
+        End Get
+    End Property
+End Class

@@ -1,0 +1,87 @@
+' Drives the program's windows as a user would: finds controls by their text, and answers the
+' modal dialogs (message boxes, input boxes, file dialogs) that an action opens.
+Public Module UI
+    Public Function Find(Of T As Control)(ByVal root As Control, ByVal text As String) As T
+        For Each child As Control In root.Controls
+            If TypeOf child Is T AndAlso child.Text = text Then Return CType(child, T)
+            Dim found As T = Find(Of T)(child, text)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    Public Sub Click(ByVal root As Control, ByVal text As String)
+        Find(Of Button)(root, text).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' Runs the action; each modal dialog it opens is handed, in order, to the next answer.
+    Public Sub Answering(ByVal action As Action, ByVal ParamArray answers As Action(Of Form)())
+        Dim pending As New Queue(Of Action(Of Form))(answers)
+        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim poll As New Timer With {.Interval = 200}
+        AddHandler poll.Tick, Sub()
+                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
+                                  If dialog IsNot Nothing AndAlso pending.Count > 0 Then
+                                      seen.Add(dialog)
+                                      pending.Dequeue()(dialog)
+                                  End If
+                              End Sub
+        poll.Start()
+        Try
+            action()
+        Finally
+            poll.Stop()
+        End Try
+        Assert.Empty(pending)
+    End Sub
+
+    ' A message box's text, then it is closed with the given answer.
+    Public Function Reply(ByVal answer As DialogResult, ByVal seen As List(Of String)) As Action(Of Form)
+        Return Sub(box)
+                   seen.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                   box.DialogResult = answer
+               End Sub
+    End Function
+
+    ' Types the text into a dialog's text field (an input box's, or a file dialog's name) and
+    ' confirms.
+    Public Function Enter(ByVal text As String) As Action(Of Form)
+        Return Sub(dialog)
+                   Dim field As Control = All(dialog).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
+                   field.Text = text
+                   CType(All(dialog).First(Function(c) TypeOf c Is Button AndAlso {"OK", "&Save", "Save"}.Contains(c.Text)), Button).PerformClick()
+               End Sub
+    End Function
+
+    Private Function All(ByVal root As Control) As IEnumerable(Of Control)
+        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
+    End Function
+End Module
+
+' Each test starts with no window open and the program's settings as on a fresh install.
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected Sub New()
+        MYIP_Basic.My.Settings.Reset()
+    End Sub
+
+    Protected Function StartMain() As MYIP_Basic.App_main
+        Dim main As MYIP_Basic.App_main = MyProject.Forms.App_main
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Protected Function Agreed() As MYIP_Basic.App_main
+        MYIP_Basic.My.Settings.Agree = "yes"
+        Return StartMain()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
