@@ -10,6 +10,13 @@ Public Module UI
         Return Nothing
     End Function
 
+    ' Follows a link label's link, as a click on it does.
+    Public Sub Follow(ByVal root As Control, ByVal text As String)
+        Dim link As LinkLabel = Find(Of LinkLabel)(root, text)
+        link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Application.DoEvents()
+    End Sub
+
     Public Sub Click(ByVal root As Control, ByVal text As String)
         Find(Of Button)(root, text).PerformClick()
         Application.DoEvents()
@@ -85,3 +92,20 @@ Public MustInherit Class ProgramTest
         Next
     End Sub
 End Class
+
+' The web stand-in, on the port of the http_proxy setting that the tests run with.
+Public Module Web
+    Private ReadOnly versionFile As String = IO.Path.GetTempFileName()
+    Private running As Boolean
+
+    Public Sub Serve(Optional ByVal latestVersion As String = "4.0.0.0")
+        IO.File.WriteAllText(versionFile, latestVersion)
+        If Not running Then WebServer.WebServer.Start(New Uri(Environment.GetEnvironmentVariable("http_proxy")).Port, versionFile)
+        running = True
+    End Sub
+
+    Public Sub StopServing()
+        If running Then WebServer.WebServer.Stop()
+        running = False
+    End Sub
+End Module

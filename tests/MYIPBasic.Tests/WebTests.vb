@@ -1,0 +1,58 @@
+Public Class WebTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub MyIPFillsBothBoxesFromTheWebStandIn()
+        Web.Serve()
+        Dim main = Agreed()
+        UI.Click(main, "MY IP")
+        Assert.Equal("127.0.0.1", main.TextBox1.Text)
+        Assert.Equal(Net.Dns.GetHostEntry("127.0.0.1").HostName, main.TextBox3.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionIsAvailableOnlyWhileTheSiteAnswers()
+        Dim main = Agreed()
+        Web.Serve()
+        Assert.True(main.IsConnectionAvailable())
+        Web.StopServing()
+        Assert.False(main.IsConnectionAvailable())
+    End Sub
+
+    <Fact>
+    Public Sub MainUpdateCheckTellsANewerVersionFromTheSame()
+        Dim main = Agreed()
+        Dim messages As New List(Of String)
+        Web.Serve("4.0.0.0")
+        UI.Answering(Sub() UI.Click(main, "Update"), UI.Reply(DialogResult.OK, messages))
+        Web.Serve("4.0.0.1")
+        UI.Answering(Sub() UI.Click(main, "Update"), UI.Reply(DialogResult.No, messages))
+        Assert.Equal("There is no new version available!", messages(0))
+        Assert.StartsWith("There is a new verison available.", messages(1))
+    End Sub
+
+    <Fact>
+    Public Sub AboutUpdateComparesVersionsAsNumbers()
+        Agreed()
+        Dim about = MyProject.Forms.App_About
+        about.Show()
+        Dim messages As New List(Of String)
+        Web.Serve("10.0.0.0")
+        UI.Answering(Sub() UI.Click(about, "Update"), UI.Reply(DialogResult.No, messages))
+        Assert.StartsWith("There is a new verison available.", messages.Single())
+    End Sub
+
+    <Fact>
+    Public Sub LookupReturnsThePageForTheAddressInTheIPBox()
+        Web.Serve()
+        Dim main = Agreed()
+        main.TextBox1.Text = "127.0.0.1"
+        UI.Follow(main, "Lookup")
+        Dim lookup = MyProject.Forms.App_Lookup
+        Assert.True(lookup.Visible)
+        Assert.False(main.Enabled)
+        Assert.Contains("Host name: " & Net.Dns.GetHostEntry("127.0.0.1").HostName, lookup.Lookup())
+        UI.Click(lookup, "Done")
+        Assert.True(main.Enabled)
+    End Sub
+End Class
