@@ -35,6 +35,8 @@ Public Class RibbonControl
         Next
         ' Docked first, so the panels fill what is left below it.
         header.SendToBack()
+        ' Sized to its contents, the ribbon holds the strip and a panel of one row of bars.
+        If AutoSize Then Height = Math.Max(Height, header.Height + 60 + Padding.Vertical)
         MyBase.OnCreateControl()
     End Sub
 End Class

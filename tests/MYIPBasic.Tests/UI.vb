@@ -3,7 +3,7 @@
 Public Module UI
     Public Function Find(Of T As Control)(ByVal root As Control, ByVal text As String) As T
         For Each child As Control In root.Controls
-            If TypeOf child Is T AndAlso child.Text = text Then Return CType(child, T)
+            If TypeOf child Is T AndAlso (text Is Nothing OrElse child.Text = text) Then Return CType(child, T)
             Dim found As T = Find(Of T)(child, text)
             If found IsNot Nothing Then Return found
         Next
@@ -22,6 +22,20 @@ Public Module UI
         Application.DoEvents()
     End Sub
 
+    ' Picks an entry of the File menu.
+    Public Sub Menu(ByVal main As Form, ByVal text As String)
+        Find(Of Button)(main, "&File").ContextMenuStrip.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = text).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' Prints the document as the action makes it print, and returns its pages.
+    Public Function Pages(ByVal document As Drawing.Printing.PrintDocument, ByVal action As Action) As Integer
+        Dim preview As New Drawing.Printing.PreviewPrintController
+        document.PrintController = preview
+        action()
+        Return preview.GetPreviewPageInfo().Length
+    End Function
+
     ' Runs the action; each modal dialog it opens is handed, in order, to the next answer.
     Public Sub Answering(ByVal action As Action, ByVal ParamArray answers As Action(Of Form)())
         Dim pending As New Queue(Of Action(Of Form))(answers)
@@ -31,7 +45,9 @@ Public Module UI
                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
                                   If dialog IsNot Nothing AndAlso pending.Count > 0 Then
                                       seen.Add(dialog)
-                                      pending.Dequeue()(dialog)
+                                      ' Answered from the message loop, so this timer goes on while the
+                                      ' answer opens another dialog.
+                                      dialog.BeginInvoke(pending.Dequeue(), dialog)
                                   End If
                               End Sub
         poll.Start()
@@ -51,11 +67,11 @@ Public Module UI
                End Sub
     End Function
 
-    ' Types the text into a dialog's text field (an input box's, or a file dialog's name) and
-    ' confirms.
+    ' Types the text into a dialog's text field (an input box's, or a file dialog's name, its last
+    ' combo box) and confirms.
     Public Function Enter(ByVal text As String) As Action(Of Form)
         Return Sub(dialog)
-                   Dim field As Control = All(dialog).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
+                   Dim field As Control = If(All(dialog).OfType(Of TextBox)().FirstOrDefault(), All(dialog).Last(Function(c) c.GetType() Is GetType(ComboBox)))
                    field.Text = text
                    CType(All(dialog).First(Function(c) TypeOf c Is Button AndAlso {"OK", "&Save", "Save"}.Contains(c.Text)), Button).PerformClick()
                End Sub
