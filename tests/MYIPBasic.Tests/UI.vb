@@ -125,3 +125,26 @@ Public Module Web
         running = False
     End Sub
 End Module
+
+' Maps host names while it lasts, with a hosts file bind-mounted over /etc/hosts (the tests run
+' in a private mount namespace).
+Public Class HostsMapping
+    Implements IDisposable
+
+    Public Sub New(ByVal hosts As String)
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, hosts)
+        Run("mount", "--bind " & file & " /etc/hosts")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run("umount", "/etc/hosts")
+    End Sub
+
+    Private Shared Sub Run(ByVal command As String, ByVal arguments As String)
+        Using p As Process = Process.Start(New ProcessStartInfo(command, arguments) With {.UseShellExecute = False})
+            p.WaitForExit()
+            Assert.Equal(0, p.ExitCode)
+        End Using
+    End Sub
+End Class
