@@ -60,13 +60,11 @@ Public Class BaseItem
 
     Protected Overridable Sub UpdateView()
         If View Is Nothing Then Return
-        View.Text = DisplayText
-        If TypeOf View Is ButtonBase Then
-            With CType(View, ButtonBase)
-                .Image = mImage
-                .TextImageRelation = If(ImagePosition = eImagePosition.Top, TextImageRelation.ImageAboveText, TextImageRelation.ImageBeforeText)
-            End With
-        End If
+        With CType(View, ButtonBase)
+            .Text = DisplayText
+            .Image = mImage
+            .TextImageRelation = If(ImagePosition = eImagePosition.Top, TextImageRelation.ImageAboveText, TextImageRelation.ImageBeforeText)
+        End With
     End Sub
 
     Protected Friend Sub OnClick(ByVal e As EventArgs)
