@@ -1,6 +1,6 @@
 ' Stand-in for the WinNT: provider of System.DirectoryServices (Windows' network browsing).
 ' "WinNT:" holds one domain, WORKGROUP; "WinNT://WORKGROUP" holds one computer per host name
-' of a hosts file: the one WINNT_HOSTS names, else /etc/hosts.
+' of /etc/hosts.
 Imports System.IO
 
 Public Class DirectoryEntry
@@ -13,8 +13,7 @@ Public Class DirectoryEntry
             If Path = "WinNT:" Then
                 Return {New DirectoryEntry With {.Path = "WinNT://WORKGROUP", .Name = "WORKGROUP", .SchemaClassName = "Domain"}}
             ElseIf Path = "WinNT://WORKGROUP" Then
-                Dim hostsFile As String = If(Environment.GetEnvironmentVariable("WINNT_HOSTS"), "/etc/hosts")
-                Return File.ReadAllLines(hostsFile) _
+                Return File.ReadAllLines("/etc/hosts") _
                     .SelectMany(Function(line) line.Split("#"c)(0).Split({" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries).Skip(1)) _
                     .Distinct() _
                     .Select(Function(host) New DirectoryEntry With {.Path = Path & "/" & host, .Name = host, .SchemaClassName = "Computer"})

@@ -4,7 +4,7 @@ Public Class MainTests
     <Fact>
     Public Sub ConnectionIsOnAndTheNetworkIsListedWhenGoogleAnswers()
         Using New HostsMapping("127.0.0.1 localhost www.google.com" & vbLf & "127.0.0.2 testbox # a test computer" & vbLf)
-            Dim main = Agreed()
+            Dim main As MYIP_Basic.App_main = Agreed()
             Assert.Equal("Connection is ON", main.LabelItem1.Text)
             Assert.Equal({"localhost", "www.google.com", "testbox"}, main.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             main.ListView1.Items(2).Selected = True
@@ -16,14 +16,14 @@ Public Class MainTests
 
     <Fact>
     Public Sub ConnectionIsOffAndNothingIsListedWithoutAnAnswer()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         Assert.Equal("Connection is OFF", main.LabelItem1.Text)
         Assert.Empty(main.ListView1.Items)
     End Sub
 
     <Fact>
     Public Sub WebsiteIPShowsTheFirstAddressOrSaysSorry()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         UI.Answering(Sub() UI.Click(main, "Get Website IP"), UI.Enter("localhost"))
         Assert.Equal("127.0.0.1", main.TextBox1.Text)
         Assert.Equal("localhost", main.TextBox3.Text)
@@ -34,7 +34,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub TrayHidesTheWindowUntilTheTrayMenuShowsIt()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         UI.Click(main, "Tray")
         Assert.False(main.Visible)
         Assert.True(main.NI1.Visible)
@@ -45,7 +45,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub AboutHidesTheMainWindowUntilDone()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         UI.Find(Of RadioButton)(main, "Help").PerformClick()
         UI.Click(main, "About")
         Assert.False(main.Visible)

@@ -12,8 +12,8 @@ Public Class ToolTests
     <InlineData("IP Tools", "Renew IP", "Renew IP", "Renewing")>
     <InlineData("IP Tools", "Release IP", "Release IP", "Releasing")>
     Public Sub IPConfigWindowsShowTheCommandsOutputWhileMainIsDisabled(ByVal tab As String, ByVal opener As String, ByVal command As String, ByVal expected As String)
-        Dim main = Agreed()
-        Dim window = Open(main, tab, opener)
+        Dim main As MYIP_Basic.App_main = Agreed()
+        Dim window As Form = Open(main, tab, opener)
         Assert.False(main.Enabled)
         UI.Click(window, command)
         Assert.Contains(expected, UI.Find(Of TextBox)(window, Nothing).Text)
@@ -24,17 +24,18 @@ Public Class ToolTests
 
     <Fact>
     Public Sub PingShowsFourEchoesOfTheHostAndNothingForAnEmptyBox()
-        Dim window = CType(Open(Agreed(), "IP Tools", "Ping IP / Website"), MYIP_Basic.App_Ping)
-        UI.Click(window, "Ping IP")
-        Assert.Equal("", window.TextBox1.Text)
+        Dim window As MYIP_Basic.App_Ping = CType(Open(Agreed(), "IP Tools", "Ping IP / Website"), MYIP_Basic.App_Ping)
         window.TextBox2.Text = "localhost"
         UI.Click(window, "Ping IP")
         Assert.Contains("4 packets transmitted, 4 received", window.TextBox1.Text)
+        window.TextBox2.Text = ""
+        UI.Click(window, "Ping IP")
+        Assert.Equal("", window.TextBox1.Text)
     End Sub
 
     <Fact>
     Public Sub SaveAppendsTheOutputToTheChosenFile()
-        Dim window = CType(Open(Agreed(), "Start Here", "Get Network IP"), MYIP_Basic.App_Network)
+        Dim window As MYIP_Basic.App_Network = CType(Open(Agreed(), "Start Here", "Get Network IP"), MYIP_Basic.App_Network)
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         window.TextBox1.Text = "scan output"
         UI.Answering(Sub() UI.Click(window, "Save"), UI.Enter(file))
@@ -45,18 +46,18 @@ Public Class ToolTests
     <Fact>
     Public Sub LongOutputPrintsOnMorePagesButReleasePrintsOne()
         Dim longText As String = String.Join(vbCrLf, Enumerable.Range(1, 200).Select(Function(i) "line " & i))
-        Dim network = CType(Open(Agreed(), "Start Here", "Get Network IP"), MYIP_Basic.App_Network)
+        Dim network As MYIP_Basic.App_Network = CType(Open(Agreed(), "Start Here", "Get Network IP"), MYIP_Basic.App_Network)
         network.TextBox1.Text = longText
         Assert.True(UI.Pages(network.PrintDocument1, Sub() UI.Click(network, "Print")) > 1)
         UI.Click(network, "Done")
-        Dim release = CType(Open(MyProject.Forms.App_main, "IP Tools", "Release IP"), MYIP_Basic.App_IPRelease)
+        Dim release As MYIP_Basic.App_IPRelease = CType(Open(MyProject.Forms.App_main, "IP Tools", "Release IP"), MYIP_Basic.App_IPRelease)
         release.TextBox1.Text = longText
         Assert.Equal(1, UI.Pages(release.PrintDocument1, Sub() UI.Click(release, "Print")))
     End Sub
 
     <Fact>
     Public Sub FileSaveWritesTheAddressAndHostName()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         main.TextBox1.Text = "127.0.0.1"
         main.TextBox3.Text = "localhost"
@@ -66,7 +67,7 @@ Public Class ToolTests
 
     <Fact>
     Public Sub FilePrintPrintsTheIPBox()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         main.TextBox1.Text = "127.0.0.1"
         Assert.Equal(1, UI.Pages(main.PrintDocument1, Sub() UI.Menu(main, "&Print...")))
     End Sub

@@ -4,7 +4,7 @@ Public Class WebTests
     <Fact>
     Public Sub MyIPFillsBothBoxesFromTheWebStandIn()
         Web.Serve()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         UI.Click(main, "MY IP")
         Assert.Equal("127.0.0.1", main.TextBox1.Text)
         Assert.Equal(Net.Dns.GetHostEntry("127.0.0.1").HostName, main.TextBox3.Text)
@@ -12,7 +12,7 @@ Public Class WebTests
 
     <Fact>
     Public Sub ConnectionIsAvailableOnlyWhileTheSiteAnswers()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         Web.Serve()
         Assert.True(main.IsConnectionAvailable())
         Web.StopServing()
@@ -21,7 +21,7 @@ Public Class WebTests
 
     <Fact>
     Public Sub MainUpdateCheckTellsANewerVersionFromTheSame()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         Dim messages As New List(Of String)
         Web.Serve("4.0.0.0")
         UI.Answering(Sub() UI.Click(main, "Update"), UI.Reply(DialogResult.OK, messages))
@@ -34,7 +34,7 @@ Public Class WebTests
     <Fact>
     Public Sub AboutUpdateComparesVersionsAsNumbers()
         Agreed()
-        Dim about = MyProject.Forms.App_About
+        Dim about As MYIP_Basic.App_About = MyProject.Forms.App_About
         about.Show()
         Dim messages As New List(Of String)
         Web.Serve("10.0.0.0")
@@ -45,10 +45,10 @@ Public Class WebTests
     <Fact>
     Public Sub LookupReturnsThePageForTheAddressInTheIPBox()
         Web.Serve()
-        Dim main = Agreed()
+        Dim main As MYIP_Basic.App_main = Agreed()
         main.TextBox1.Text = "127.0.0.1"
         UI.Follow(main, "Lookup")
-        Dim lookup = MyProject.Forms.App_Lookup
+        Dim lookup As MYIP_Basic.App_Lookup = MyProject.Forms.App_Lookup
         Assert.True(lookup.Visible)
         Assert.False(main.Enabled)
         Assert.Contains("Host name: " & Net.Dns.GetHostEntry("127.0.0.1").HostName, lookup.Lookup())
