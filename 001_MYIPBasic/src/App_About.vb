@@ -42,16 +42,22 @@ Public Class App_About
         Dim latestver As String
         ' The running version to compare against; it has to be raised with each release.
         filever = "4.0.0.0"
-        ' Blocks the UI thread until the reply arrives; a failed request throws out of this
-        ' handler.
-        latestver = wc.DownloadString("http://www.sample-site.example/file/fileversion.txt")
+        ' Blocks the UI thread until the reply arrives; a failed request is reported and ends the
+        ' check.
+        Try
+            latestver = wc.DownloadString("http://www.sample-site.example/file/fileversion.txt")
+        Catch ex As Exception
+            MsgBox("Sorry an error has occured, Please check your internet connection and try again.")
+            Exit Sub
+        End Try
         Dim latestVersion As Version = Nothing
         Dim currentVersion As Version = Nothing
         Dim isNewer As Boolean
         If Version.TryParse(latestver.Trim(), latestVersion) AndAlso Version.TryParse(filever, currentVersion) Then
             isNewer = latestVersion > currentVersion
         Else
-            isNewer = latestver > filever
+            ' A reply that is no version number is not taken for a newer version.
+            isNewer = False
         End If
         If isNewer Then
             'latestver > filever then there is a new version available.

@@ -36,14 +36,16 @@ Public Class App_IPRelease
 
         Try
             Dim fs As StreamWriter
-            ' AppendText adds to an existing file instead of replacing it, so saving twice to one
-            ' name keeps both results. A missing file is created.
-            fs = File.AppendText(Dialog.FileName)
-            fs.Write(TextBox1.Text)
-            fs.Flush()
-            fs.Close()
+            ' CreateText replaces an existing file, as the dialog's overwrite prompt says, and
+            ' creates a missing one; Using closes it even when a write fails.
+            fs = File.CreateText(Dialog.FileName)
+            Using fs
+                fs.Write(TextBox1.Text)
+                fs.Flush()
+                fs.Close()
+            End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "MyIP Basic - Error")
         End Try
 
     End Sub
@@ -76,9 +78,13 @@ Public Class App_IPRelease
     ''' </summary>
     Private StringToPrint As String
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' One call draws the whole text clipped to the margins. HasMorePages is never set, so
-        ' anything past the first page is lost.
-        e.Graphics.DrawString(StringToPrint, TextBox1.Font, Brushes.Black, e.MarginBounds)
+        ' Draws what fits in the margins less one line height; the rest is left in StringToPrint
+        ' and HasMorePages asks for another page for it.
+        Dim charsFitted, linesFilled As Integer
+        e.Graphics.MeasureString(StringToPrint, TextBox1.Font, New SizeF(e.MarginBounds.Width, e.MarginBounds.Height - TextBox1.Font.GetHeight(e.Graphics)), New StringFormat(), charsFitted, linesFilled)
+        e.Graphics.DrawString(StringToPrint.Substring(0, charsFitted), TextBox1.Font, Brushes.Black, e.MarginBounds)
+        StringToPrint = StringToPrint.Substring(charsFitted)
+        e.HasMorePages = StringToPrint <> ""
 
     End Sub
 
@@ -117,6 +123,7 @@ Public Class App_IPRelease
             ' a full pipe. Both calls run on the UI thread, so the window stops responding until
             ' ipconfig exits.
             myProcess.WaitForExit()
+            myProcess.Close()
 
 
         Catch w As Win32Exception

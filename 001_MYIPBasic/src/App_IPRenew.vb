@@ -35,6 +35,7 @@ Public Class App_IPRenew
             TextBox1.Text = Replace((myProcess.StandardOutput.ReadToEnd), vbCr & vbCr, vbCr)
 
             myProcess.WaitForExit()
+            myProcess.Close()
         Catch objException As Win32Exception
             TextBox1.Text = "Error Detected:" & vbCrLf
             TextBox1.Text &= objException.Message
@@ -54,14 +55,18 @@ Public Class App_IPRenew
 
         Try
             Dim oWrite As StreamWriter
-            ' Appends to a chosen existing file instead of overwriting it.
-            oWrite = File.AppendText(SaveFileDialog1.FileName)
+            ' Replaces a chosen existing file, as the dialog's overwrite prompt says; Using closes it
+            ' even when a write fails.
+            oWrite = File.CreateText(SaveFileDialog1.FileName)
+            Using oWrite
 
-            oWrite.Write(TextBox1.Text)
+                oWrite.Write(TextBox1.Text)
 
-            oWrite.Flush()
-            oWrite.Close()
+                oWrite.Flush()
+                oWrite.Close()
+            End Using
         Catch exp As Exception
+            MsgBox(exp.Message, MsgBoxStyle.Information, "MYIP Basic - Error")
         End Try
     End Sub
 

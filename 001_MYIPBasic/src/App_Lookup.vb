@@ -4,7 +4,7 @@ Imports System.IO
 Public Class App_Lookup
     'Lookup using HTTP Request
     Public Function Lookup() As String
-        Dim url As New Uri("http://whois-lookup.example/file/whois.php?domain=" & App_main.TextBox1.Text)
+        Dim url As New Uri("http://whois-lookup.example/file/whois.php?domain=" & Uri.EscapeDataString(App_main.TextBox1.Text))
         'Create an HttpWebRequest
         Dim request As HttpWebRequest = WebRequest.Create(url)
         request.Method = "GET"
@@ -31,20 +31,26 @@ Public Class App_Lookup
         saveme.Filter = "WebPage Files (*.htm)|*.htm"
         saveme.CheckPathExists = True
         saveme.Title = "Save"
-        saveme.ShowDialog(Me)
+        If saveme.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         Try
-            Dim sw As StreamWriter = File.AppendText(saveme.FileName)
-            sw.Write(text2save)
-            sw.Flush()
-            sw.Close()
+            Using sw As StreamWriter = File.CreateText(saveme.FileName)
+                sw.Write(text2save)
+                sw.Flush()
+                sw.Close()
+            End Using
         Catch e1 As Exception
-
+            MsgBox(e1.Message, MsgBoxStyle.Information, "MyIP Basic - Error")
         End Try
     End Sub
     'Load function perform on load
     Private Sub App_Lookup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         App_main.Enabled = False
-        Lookup()
+        ' A failed lookup is reported; Done still enables the main window again.
+        Try
+            Lookup()
+        Catch ex As Exception
+            MsgBox("Sorry an error has occured, Please check your internet connection and try again.")
+        End Try
     End Sub
 
     'Text still to be printed

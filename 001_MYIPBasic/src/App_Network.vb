@@ -20,19 +20,22 @@ Public Class App_Network
         SaveFile.Filter = "Plain Text Files (*.txt)|*.txt|All files (*.*)|*.*"
         SaveFile.CheckPathExists = True
         SaveFile.Title = "Save"
-        SaveFile.ShowDialog(Me)
+        If SaveFile.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
 
         Try
-            ' AppendText adds to an existing file rather than replacing it. A cancelled dialog
-            ' gives an empty FileName, which ends up in the Catch.
-            MyFileStream = File.AppendText(SaveFile.FileName)
-            MyFileStream.Write(TextBox1.Text)
-            MyFileStream.Flush()
-            MyFileStream.Close()
+            ' CreateText replaces an existing file, as the dialog's overwrite prompt says; Using
+            ' closes it even when a write fails.
+            MyFileStream = File.CreateText(SaveFile.FileName)
+            Using MyFileStream
+                MyFileStream.Write(TextBox1.Text)
+                MyFileStream.Flush()
+                MyFileStream.Close()
+            End Using
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "MyIP Basic - Error")
         End Try
 
     End Sub
@@ -104,6 +107,7 @@ Public Class App_Network
             ' ReadToEnd runs before WaitForExit so a full redirected output buffer cannot leave
             ' ipconfig blocked while this waits.
             pProcess.WaitForExit()
+            pProcess.Close()
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message + ". " + "Error Detected.")
         End Try

@@ -29,6 +29,7 @@ Public Class App_Ping
             ' becomes "a\r\n".
             TextBox1.Text = Replace(ping.StandardOutput.ReadToEnd, vbCr & vbCr, vbCr)
             ping.WaitForExit()
+            ping.Close()
 
         Catch ex As System.ComponentModel.Win32Exception
             ' Only start failures, such as ping not being found, land here.
@@ -48,17 +49,20 @@ Public Class App_Ping
 
         Try
             Dim strsave As IO.StreamWriter
-            ' Appends, so saving twice to the same file adds the text again.
-            strsave = IO.File.AppendText(save_dlg.FileName)
-            strsave.Write(TextBox1.Text)
+            ' Replaces the file, as the dialog's overwrite prompt says; Using closes it even when a
+            ' write fails.
+            strsave = IO.File.CreateText(save_dlg.FileName)
+            Using strsave
+                strsave.Write(TextBox1.Text)
 
 
-            'flushes the content to the text file
-            strsave.Flush()
-            strsave.Close()
+                'flushes the content to the text file
+                strsave.Flush()
+                strsave.Close()
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "MyIP Pro - Error")
         End Try
 
     End Sub

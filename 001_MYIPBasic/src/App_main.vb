@@ -9,9 +9,7 @@ Public Class App_main
     ''' Fetches the public address as plain text and fills TextBox1 and TextBox3 as a side effect.
     ''' </summary>
     Public Function GetIP() As String
-        ' Under On Error Resume Next, a failing step is skipped and the next one runs. Errors
-        ' never reach the caller's Try/Catch, and the return value can be Nothing.
-        On Error Resume Next
+        ' A failing request or lookup throws, and the caller's Try/Catch reports it.
         Dim strRemoteHost As String
         Dim srRemoteHost As StreamReader
         Dim uriGetIP As New Uri("http://ipinfo-home.example/file/curip.php")
@@ -116,17 +114,20 @@ Public Class App_main
         SaveIP.Filter = "Plain Text Files (*.txt)|*.txt|All files (*.*)|*.*"
         SaveIP.CheckPathExists = True
         SaveIP.Title = "Save"
-        ' The dialog result is not checked. On Cancel, FileName is empty and AppendText throws,
-        ' and the empty Catch below swallows it.
-        SaveIP.ShowDialog(Me)
+        ' Cancelling leaves before any file is opened.
+        If SaveIP.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         Try
             Dim ipwrite As StreamWriter
-            ' This appends to the file, so saving to the same file again adds another block.
-            ipwrite = File.AppendText(SaveIP.FileName)
-            ipwrite.Write("IP Address: " + TextBox1.Text + vbNewLine + "Host Name: " + TextBox3.Text)
-            ipwrite.Flush()
-            ipwrite.Close()
+            ' This replaces the file, as the dialog's overwrite prompt says; Using closes it even
+            ' when a write fails.
+            ipwrite = File.CreateText(SaveIP.FileName)
+            Using ipwrite
+                ipwrite.Write("IP Address: " + TextBox1.Text + vbNewLine + "Host Name: " + TextBox3.Text)
+                ipwrite.Flush()
+                ipwrite.Close()
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "MYIP Basic - Error")
         End Try
 #End Region
     End Sub
@@ -207,12 +208,16 @@ Public Class App_main
                                         ' 0 is the image index in the ListView's image list.
                                         ListView1.Items.Add(Computer.Name, 0)
                                     End If
+                                    Computer.Dispose()
                                 Next
+                                Computers.Dispose()
                             End If
+                            Domain.Dispose()
                         Next
                     Catch ex As Exception
                         MsgBox("Error While Reading Network. Please try again later.")
                     Finally
+                        Domains.Dispose()
                         Domains = Nothing
                     End Try
 #End Region
@@ -230,9 +235,17 @@ Public Class App_main
             If My.Settings.Agree = "yes" Then
                 Dim myco As New System.Net.WebClient
                 Dim versionnumber As String = "4.0.0.0"
-                Dim versioninfo As String = myco.DownloadString("http://ipinfo-home.example/file/fileversion.txt")
+                Dim versioninfo As String
+                Try
+                    versioninfo = myco.DownloadString("http://ipinfo-home.example/file/fileversion.txt")
+                Catch ex As Exception
+                    MsgBox("Sorry an error has occured, Please check your internet connection and try again.")
+                    Exit Sub
+                End Try
                 Dim response As Integer
-                If (versioninfo > versionnumber) Then
+                ' Compared as version numbers; a reply that is no version number is not newer.
+                Dim latestVersion As Version = Nothing
+                If (Version.TryParse(versioninfo.Trim(), latestVersion) AndAlso latestVersion > New Version(versionnumber)) Then
                     response = MessageBox.Show("There is a new verison available." + vbNewLine + "Would you like to download the latest update?", "MYIP Basic Updater", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     If (response = DialogResult.Yes) Then
                         System.Diagnostics.Process.Start("http://ipinfo-home.example/file/myipbasic.zip")
@@ -271,7 +284,7 @@ Public Class App_main
                 TextBox1.Text = ListView1.SelectedItems(index).Text
                 Dim NewIP As IPHostEntry = Dns.GetHostEntry(TextBox1.Text)
                 Dim ipaddress() As System.Net.IPAddress = NewIP.AddressList
-                TextBox3.Text = ipaddress(index).ToString
+                TextBox3.Text = ipaddress(0).ToString
             Catch ex As Exception
             End Try
         Next index

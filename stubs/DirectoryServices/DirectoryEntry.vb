@@ -4,6 +4,7 @@
 Imports System.IO
 
 Public Class DirectoryEntry
+    Inherits System.ComponentModel.Component
     Public Property Path As String
     Public Property Name As String
     Public Property SchemaClassName As String

@@ -33,18 +33,32 @@ Public Class ToolTests
         Assert.Equal("", window.TextBox1.Text)
     End Sub
 
-    <Fact>
-    Public Sub SaveAppendsTheOutputToTheChosenFile()
-        Dim window As MYIP_Basic.App_Network = CType(Open(Agreed(), "Start Here", "Get Network IP"), MYIP_Basic.App_Network)
+    <Theory>
+    <InlineData("Start Here", "Get Network IP")>
+    <InlineData("IP Tools", "Renew IP")>
+    <InlineData("IP Tools", "Release IP")>
+    <InlineData("IP Tools", "Ping IP / Website")>
+    Public Sub SaveReplacesTheChosenFileOrSaysWhyItCannot(ByVal tab As String, ByVal opener As String)
+        Dim window As Form = Open(Agreed(), tab, opener)
+        Dim output As TextBox = CType(window.Controls.Find("TextBox1", True).Single(), TextBox)
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
-        window.TextBox1.Text = "scan output"
+        output.Text = "old output"
         UI.Answering(Sub() UI.Click(window, "Save"), UI.Enter(file))
+        output.Text = "output"
         UI.Answering(Sub() UI.Click(window, "Save"), UI.Enter(file), UI.Reply(DialogResult.Yes, New List(Of String)))
-        Assert.Equal("scan outputscan output", IO.File.ReadAllText(file))
+        Assert.Equal("output", IO.File.ReadAllText(file))
+        ' A file on a full disk: a small file system, filled up (the tests run in their own mount
+        ' namespace).
+        Dim disk As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Process.Start("mount", "-t tmpfs -o size=4k tmpfs " & disk).WaitForExit()
+        IO.File.WriteAllBytes(IO.Path.Combine(disk, "fill"), New Byte(4095) {})
+        Dim messages As New List(Of String)
+        UI.Answering(Sub() UI.Click(window, "Save"), UI.Enter(IO.Path.Combine(disk, "output.txt")), UI.Reply(DialogResult.OK, messages))
+        Assert.StartsWith("Disk full", messages.Single())
     End Sub
 
     <Fact>
-    Public Sub LongOutputPrintsOnMorePagesButReleasePrintsOne()
+    Public Sub LongOutputPrintsOnMorePages()
         Dim longText As String = String.Join(vbCrLf, Enumerable.Range(1, 200).Select(Function(i) "line " & i))
         Dim network As MYIP_Basic.App_Network = CType(Open(Agreed(), "Start Here", "Get Network IP"), MYIP_Basic.App_Network)
         network.TextBox1.Text = longText
@@ -52,7 +66,7 @@ Public Class ToolTests
         UI.Click(network, "Done")
         Dim release As MYIP_Basic.App_IPRelease = CType(Open(MyProject.Forms.App_main, "IP Tools", "Release IP"), MYIP_Basic.App_IPRelease)
         release.TextBox1.Text = longText
-        Assert.Equal(1, UI.Pages(release.PrintDocument1, Sub() UI.Click(release, "Print")))
+        Assert.True(UI.Pages(release.PrintDocument1, Sub() UI.Click(release, "Print")) > 1)
     End Sub
 
     <Fact>
@@ -61,7 +75,8 @@ Public Class ToolTests
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         main.TextBox1.Text = "127.0.0.1"
         main.TextBox3.Text = "localhost"
-        UI.Answering(Sub() UI.Menu(main, "&Save..."), UI.Enter(file))
+        IO.File.WriteAllText(file, "old")
+        UI.Answering(Sub() UI.Menu(main, "&Save..."), UI.Enter(file), UI.Reply(DialogResult.Yes, New List(Of String)))
         Assert.Equal("IP Address: 127.0.0.1" & vbNewLine & "Host Name: localhost", IO.File.ReadAllText(file))
     End Sub
 
