@@ -10,7 +10,7 @@ bash stubs/start-cups.sh
 mono stubs/WebServer/bin/Debug/net48/WebServer.exe 18080 "$PWD/stubs/WebServer/fileversion.txt" &
 trap "kill $!" EXIT
 export PATH="$PWD/stubs/bin:$PATH" http_proxy=http://127.0.0.1:18080 MONO_IOMAP=all
-run=(mono 001_MYIPBasic/src/bin/Debug/net48/MYIPBasic.exe)
+run=(mono MYIPBasic/src/bin/Debug/net48/MYIPBasic.exe)
 [ -n "${DISPLAY:-}" ] || run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}")
 if [ "${1:-}" = --online ]; then
   hosts=$(mktemp)

@@ -3,6 +3,6 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build MYIPBasic.slnx -v q -nologo >/dev/null
-run=(mono 002_VISITMYIPBASIC/src/bin/Debug/net48/VISITMYIPBASIC.exe)
+run=(mono VISITMYIPBASIC/src/bin/Debug/net48/VISITMYIPBASIC.exe)
 [ -n "${DISPLAY:-}" ] || run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}")
 "${run[@]}"
