@@ -57,8 +57,7 @@ Public Class App_Lookup
     Dim StringToPrint As String
 
     Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
-        Dim text2print As String = WebBrowser1.DocumentText
-        StringToPrint = text2print
+        StringToPrint = WebBrowser1.DocumentText
         Try
             PrintDocument1.Print()
         Catch ex As Exception
@@ -67,7 +66,6 @@ Public Class App_Lookup
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim text2print As String = WebBrowser1.DocumentText
         Dim CharsFitted As Integer
         Dim LinesFilled As Integer
         Dim printFont As System.Drawing.Font = System.Drawing.SystemFonts.DefaultFont

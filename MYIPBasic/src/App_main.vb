@@ -87,7 +87,7 @@ Public Class App_main
             If My.Settings.Agree = "yes" Then
                 Try
                     ' GetIP writes to the text boxes itself, so nothing more is needed here.
-                    Dim NewIP As String = GetIP()
+                    GetIP()
                 Catch ex As Exception
                     MsgBox("Sorry an error has occured")
                 End Try
@@ -100,9 +100,8 @@ Public Class App_main
             ' position.
             Dim NewIP As IPHostEntry = Dns.GetHostEntry(InputBox("Enter A Website Address (eg: google.com)", "MYIP Basic 3", "google.com", 1))
             Dim ipaddress() As System.Net.IPAddress = NewIP.AddressList
-            ' Nothing converts to index 0, so the first resolved address is shown. An empty
-            ' AddressList throws and is caught below.
-            TextBox1.Text = ipaddress(Nothing).ToString
+            ' The first resolved address is shown. An empty AddressList throws and is caught below.
+            TextBox1.Text = ipaddress(0).ToString
             TextBox3.Text = NewIP.HostName
         Catch ex As Exception
             MsgBox("Sorry an error has occured, Please check your internet connection and try again." + " or try without the http://")
@@ -328,7 +327,7 @@ Public Class App_main
         Else
             If My.Settings.Agree = "yes" Then
                 Try
-                    Dim NewIP As String = GetIP()
+                    GetIP()
                 Catch ex As Exception
                     MsgBox("Sorry an error has occured")
                 End Try
