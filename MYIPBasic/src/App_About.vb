@@ -37,7 +37,7 @@ Public Class App_About
 
         'Delcear System.Net.WebClient 
         Dim wc As New System.Net.WebClient
-        Dim NewerVersion As Integer
+        Dim response As Integer
         Dim filever As String
         Dim latestver As String
         ' The running version to compare against; it has to be raised with each release.
@@ -61,8 +61,8 @@ Public Class App_About
         End If
         If isNewer Then
             'latestver > filever then there is a new version available.
-            NewerVersion = MessageBox.Show("There is a new verison available." + vbCrLf + "Would you like to download the latest update?", "MYIP Basic Updater", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If NewerVersion = Windows.Forms.DialogResult.Yes Then
+            response = MessageBox.Show("There is a new verison available." + vbCrLf + "Would you like to download the latest update?", "MYIP Basic Updater", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If response = Windows.Forms.DialogResult.Yes Then
                 Process.Start("http://www.sample-site.example/file/myipbasic.zip")
             Else
                 Exit Sub

@@ -44,15 +44,15 @@ Public Class App_Network
         Dim printFont As Font
         Dim prntArea As SizeF
         Dim drawFormat As StringFormat
-        Dim charsFitted, linesFItted As Integer
+        Dim charsFitted, linesFitted As Integer
         Dim printStr As String
-        Dim prerender As RectangleF
+        Dim printRect As RectangleF
 
         drawFormat = New StringFormat
 
         printFont = TextBox1.Font
 
-        prerender = New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
+        printRect = New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
 
         ' Measuring one line shorter than the drawing rectangle means every counted character is
         ' drawn in full on this page.
@@ -60,11 +60,11 @@ Public Class App_Network
 
         drawFormat.Trimming = StringTrimming.Word
 
-        e.Graphics.MeasureString(StringToPrint, printFont, prntArea, drawFormat, charsFitted, linesFItted)
+        e.Graphics.MeasureString(StringToPrint, printFont, prntArea, drawFormat, charsFitted, linesFitted)
 
         printStr = StringToPrint.Substring(0, charsFitted)
 
-        e.Graphics.DrawString(printStr, printFont, Brushes.Black, prerender, drawFormat)
+        e.Graphics.DrawString(printStr, printFont, Brushes.Black, printRect, drawFormat)
 
         ' The unprinted rest stays in StringToPrint, and HasMorePages raises PrintPage again for
         ' it.
